@@ -42,8 +42,10 @@ Public Class Form1
         Me.p76TableAdapter.Fill(Me.priroLorDataSet.p76, Me.GetIni.Value, Me.GetFin.Value)
         Me.p75TableAdapter.Fill(Me.priroLorDataSet.p75, Me.GetIni.Value, Me.GetFin.Value)
         Me.p78TableAdapter.Fill(Me.priroLorDataSet.p78, Me.GetIni.Value, Me.GetFin.Value)
+        Me.p83TableAdapter.Fill(Me.priroLorDataSet.p83, Me.GetIni.Value, Me.GetFin.Value)
         Me.p85TableAdapter.Fill(Me.priroLorDataSet.p85, Me.GetIni.Value, Me.GetFin.Value, Me.GetIni.Value, Me.GetFin.Value)
         Me.p87TableAdapter.Fill(Me.priroLorDataSet.p87, Me.GetIni.Value, Me.GetFin.Value)
+        Me.p88TableAdapter.Fill(Me.priroLorDataSet.p88, Me.GetIni.Value, Me.GetFin.Value)
         Me.P91TableAdapter.Fill(Me.priroLorDataSet.P91, Me.GetIni.Value, Me.GetFin.Value)
         Me.p94TableAdapter.Fill(Me.priroLorDataSet.p94, Me.GetIni.Value, Me.GetFin.Value)
         Me.p106TableAdapter.Fill(Me.priroLorDataSet.p106, Me.GetIni.Value, Me.GetFin.Value)
@@ -91,6 +93,7 @@ Public Class Form1
     ''' Closing this form ends the whole application.
     ''' </summary>
     Private Sub Form1_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        RemoveHandler MyBase.Closing, AddressOf Form1_Closing
         Application.Exit()
     End Sub
 

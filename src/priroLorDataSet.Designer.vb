@@ -806,4 +806,1781 @@ Partial Public Class priroLorDataSet
         Return false
     End Function
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    Private tablep39 As p39DataTable
+    
+    Private tableRazonS As RazonSDataTable
+    
+    Private tablep54 As p54DataTable
+    
+    Private tablep55 As p55DataTable
+    
+    Private tablep56 As p56DataTable
+    
+    Private tablep0 As p0DataTable
+    
+    Private tablep61 As p61DataTable
+    
+    Private tablep63 As p63DataTable
+    
+    Private tablep6465 As p6465DataTable
+    
+    Private tablep66 As p66DataTable
+    
+    Private tablep69 As p69DataTable
+    
+    Private tablep71 As p71DataTable
+    
+    Private tablep73 As p73DataTable
+    
+    Private tablep75 As p75DataTable
+    
+    Private tablep76 As p76DataTable
+    
+    Private tablep78 As p78DataTable
+    
+    Private tablep83 As p83DataTable
+    
+    Private tablep85 As p85DataTable
+    
+    Private tablep87 As p87DataTable
+    
+    Private tablep88 As p88DataTable
+    
+    Private tableP91 As P91DataTable
+    
+    Private tablep94 As p94DataTable
+    
+    Private tablep112 As p112DataTable
+    
+    Private tablep127 As p127DataTable
+    
+    Private tablep130 As p130DataTable
+    
+    Private tablep131 As p131DataTable
+    
+    Private tablep139 As p139DataTable
+    
+    Private tablep151 As p151DataTable
+    
+    Private tablep190 As p190DataTable
+    
+    Private tablep195 As p195DataTable
+    
+    Private tablep200 As p200DataTable
+    
+    Private tablep207 As p207DataTable
+    
+    Private tablep214 As p214DataTable
+    
+    Private tablep139bkp As p139bkpDataTable
+    
+    Private tablep75b As p75bDataTable
+    
+    Private tablep1301 As p1301DataTable
+    
+    Private tablep214d As p214dDataTable
+    
+    Private tablep169 As p169DataTable
+    
+    Private tablep170 As p170DataTable
+    
+    Private tablep175 As p175DataTable
+    
+    Private tablep175b As p175bDataTable
+    
+    Private tablep180 As p180DataTable
+    
+    Private tablep185 As p185DataTable
+    
+    Private tablep175c As p175cDataTable
+    
+    Private tableRazonS1 As RazonS1DataTable
+    
+    Private tablep131_1 As p131_1DataTable
+    
+    Private tablep139_1 As p139_1DataTable
+    
+    Private tablep151_1 As p151_1DataTable
+    
+    Private tablep94_1 As p94_1DataTable
+    
+    Private tablep53_1 As p53_1DataTable
+    
+    Private tablep61_1 As p61_1DataTable
+    
+    Private tablep127_1 As p127_1DataTable
+    
+    Private tablep1301_1 As p1301_1DataTable
+    
+    Private tablep116 As p116DataTable
+    
+    Private tablep116_1 As p116_1DataTable
+    
+    Private tablep212 As p212DataTable
+    
+    Private tablep222 As p222DataTable
+    
+    Private tablep2001 As p2001DataTable
+    
+    Private tablep106 As p106DataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property RazonS() As RazonSDataTable
+        Get
+            Return Me.tableRazonS
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p54() As p54DataTable
+        Get
+            Return Me.tablep54
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p55() As p55DataTable
+        Get
+            Return Me.tablep55
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p56() As p56DataTable
+        Get
+            Return Me.tablep56
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p0() As p0DataTable
+        Get
+            Return Me.tablep0
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p61() As p61DataTable
+        Get
+            Return Me.tablep61
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p63() As p63DataTable
+        Get
+            Return Me.tablep63
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p6465() As p6465DataTable
+        Get
+            Return Me.tablep6465
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p66() As p66DataTable
+        Get
+            Return Me.tablep66
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p69() As p69DataTable
+        Get
+            Return Me.tablep69
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p71() As p71DataTable
+        Get
+            Return Me.tablep71
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p73() As p73DataTable
+        Get
+            Return Me.tablep73
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p75() As p75DataTable
+        Get
+            Return Me.tablep75
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p76() As p76DataTable
+        Get
+            Return Me.tablep76
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p78() As p78DataTable
+        Get
+            Return Me.tablep78
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p83() As p83DataTable
+        Get
+            Return Me.tablep83
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p85() As p85DataTable
+        Get
+            Return Me.tablep85
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p87() As p87DataTable
+        Get
+            Return Me.tablep87
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p88() As p88DataTable
+        Get
+            Return Me.tablep88
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property P91() As P91DataTable
+        Get
+            Return Me.tableP91
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p94() As p94DataTable
+        Get
+            Return Me.tablep94
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p112() As p112DataTable
+        Get
+            Return Me.tablep112
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p127() As p127DataTable
+        Get
+            Return Me.tablep127
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p130() As p130DataTable
+        Get
+            Return Me.tablep130
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p131() As p131DataTable
+        Get
+            Return Me.tablep131
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p139() As p139DataTable
+        Get
+            Return Me.tablep139
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p151() As p151DataTable
+        Get
+            Return Me.tablep151
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p190() As p190DataTable
+        Get
+            Return Me.tablep190
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p195() As p195DataTable
+        Get
+            Return Me.tablep195
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p200() As p200DataTable
+        Get
+            Return Me.tablep200
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p207() As p207DataTable
+        Get
+            Return Me.tablep207
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p214() As p214DataTable
+        Get
+            Return Me.tablep214
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p75b() As p75bDataTable
+        Get
+            Return Me.tablep75b
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p1301() As p1301DataTable
+        Get
+            Return Me.tablep1301
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p214d() As p214dDataTable
+        Get
+            Return Me.tablep214d
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p170() As p170DataTable
+        Get
+            Return Me.tablep170
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p175() As p175DataTable
+        Get
+            Return Me.tablep175
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p175b() As p175bDataTable
+        Get
+            Return Me.tablep175b
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p180() As p180DataTable
+        Get
+            Return Me.tablep180
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p185() As p185DataTable
+        Get
+            Return Me.tablep185
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p175c() As p175cDataTable
+        Get
+            Return Me.tablep175c
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property RazonS1() As RazonS1DataTable
+        Get
+            Return Me.tableRazonS1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p131_1() As p131_1DataTable
+        Get
+            Return Me.tablep131_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p139_1() As p139_1DataTable
+        Get
+            Return Me.tablep139_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p151_1() As p151_1DataTable
+        Get
+            Return Me.tablep151_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p94_1() As p94_1DataTable
+        Get
+            Return Me.tablep94_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p53_1() As p53_1DataTable
+        Get
+            Return Me.tablep53_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p61_1() As p61_1DataTable
+        Get
+            Return Me.tablep61_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p127_1() As p127_1DataTable
+        Get
+            Return Me.tablep127_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p1301_1() As p1301_1DataTable
+        Get
+            Return Me.tablep1301_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p116() As p116DataTable
+        Get
+            Return Me.tablep116
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p116_1() As p116_1DataTable
+        Get
+            Return Me.tablep116_1
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p212() As p212DataTable
+        Get
+            Return Me.tablep212
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p222() As p222DataTable
+        Get
+            Return Me.tablep222
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public ReadOnly Property p106() As p106DataTable
+        Get
+            Return Me.tablep106
+        End Get
+    End Property
+    
+    Partial Public Class p39DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p39"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+        End Sub
+    End Class
+    
+    Partial Public Class RazonSDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RazonS"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("RazonSocial", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p54DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p54"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumClientes", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p55DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p55"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("SumOP", GetType(Double))
+            MyBase.Columns.Add("SumIC", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p56DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p56"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("SumOP", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p0DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p0"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Folio", GetType(Integer))
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cotizacion", GetType(Double))
+            MyBase.Columns.Add("cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p61DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p61"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p63DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p63"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p6465DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p6465"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Sector", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p66DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p66"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p69DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p69"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p71DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p71"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p73DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p73"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p75DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p75"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p76DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p76"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p78DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p78"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p83DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p83"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p85DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p85"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p87DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p87"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p88DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p88"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class P91DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "P91"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Divisa", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p94DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p94"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Tipo", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p112DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p112"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p127DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p127"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p130DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p130"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p131DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p131"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p139DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p139"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Divisa", GetType(String))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p151DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p151"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Folio", GetType(Integer))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Tipo", GetType(String))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p190DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p190"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("InstMonet", GetType(String))
+            MyBase.Columns.Add("NumDivisas", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p195DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p195"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("NumClientes", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p200DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p200"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p207DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p207"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p214DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p214"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Folio", GetType(Integer))
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p139bkpDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p139bkp"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+        End Sub
+    End Class
+    
+    Partial Public Class p75bDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p75b"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Divisa", GetType(String))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("Expr1", GetType(String))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p1301DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p1301"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("Extranjero", GetType(Integer))
+            MyBase.Columns.Add("Fideicomiso", GetType(Integer))
+            MyBase.Columns.Add("Hora", GetType(String))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p214dDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p214d"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p169DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p169"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+        End Sub
+    End Class
+    
+    Partial Public Class p170DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p170"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("NumClientes", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p175DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p175bDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175b"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p180DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p180"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p185DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p185"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p175cDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p175c"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumeroDivisa", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class RazonS1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RazonS1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("RazonSocial", GetType(String))
+            MyBase.Columns.Add("RFC", GetType(String))
+        End Sub
+    End Class
+    
+    Partial Public Class p131_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p131_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Sector", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p139_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p139_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p151_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p151_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p94_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p94_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("Tipo", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p53_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p53_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumClientes", GetType(Integer))
+        End Sub
+    End Class
+    
+    Partial Public Class p61_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p61_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p127_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p127_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p1301_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p1301_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("mes", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+            MyBase.Columns.Add("ImporteCaptura", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p116DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p116"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Fecha", GetType(Date))
+            MyBase.Columns.Add("Folio", GetType(Integer))
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p116_1DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p116_1"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("ClaveCliente", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p212DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p212"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("InstMonet", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p222DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p222"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("Divisa", GetType(String))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad", GetType(Double))
+        End Sub
+    End Class
+    
+    Partial Public Class p2001DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p2001"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+        End Sub
+    End Class
+    
+    Partial Public Class p106DataTable
+        Inherits Global.System.Data.DataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "p106"
+            Me.InitClass
+        End Sub
+        
+        Friend Sub InitVars()
+        End Sub
+        
+        Private Sub InitClass()
+            MyBase.Columns.Add("PersonaMoral", GetType(Integer))
+            MyBase.Columns.Add("NumOp", GetType(Integer))
+            MyBase.Columns.Add("Cantidad2", GetType(Double))
+        End Sub
+    End Class
+    
 End Class
