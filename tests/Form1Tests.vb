@@ -25,6 +25,7 @@ Public Class Form1Tests
         Assert.False(form.lblLeyenda.Visible)
         Assert.True(form.Button1.Enabled)
         Assert.Contains("p0 (3 rows)", form.ReportViewer1.Text)
+        Assert.DoesNotContain("error", form.ReportViewer1.Text)
 
         Run(form, New Date(2026, 1, 1), New Date(2026, 12, 31))
         Assert.Equal({"4"}, Keys(form.priroLorDataSet.p0, "Folio"))
