@@ -16,12 +16,10 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameter
-        Public Property ParameterName As String
         Public Property OleDbType As OleDbType
         Public Property Value As Object
 
         Public Sub New(ByVal name As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal direction As Global.System.Data.ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As Global.System.Data.DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.ParameterName = name
             Me.OleDbType = oleDbType
             Me.Value = value
         End Sub

@@ -76,8 +76,7 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Private Shared Function RowLines(value As Object) As List(Of String)
             Dim result As New List(Of String)
-            If TypeOf value Is System.ComponentModel.IListSource Then value = DirectCast(value, System.ComponentModel.IListSource).GetList()
-            If TypeOf value Is String OrElse Not TypeOf value Is System.Collections.IEnumerable Then Return result
+            If Not TypeOf value Is System.Collections.IEnumerable Then Return result
             For Each item As Object In DirectCast(value, System.Collections.IEnumerable)
                 If TypeOf item Is DataRowView Then item = DirectCast(item, DataRowView).Row
                 If TypeOf item Is DataRow Then

@@ -59,15 +59,19 @@ Public Class RuleTests
     <Fact>
     Sub Instrument_and_currency_group_filters()
         Dim form As Form1 = Run(Proces("1,2025-07-01,C,1,100,19,A,0", "2,2025-07-01,C,2,100,19,A,0", "3,2025-07-01,C,5,100,14,A,0", "4,2025-07-01,C,6,100,25,A,0",
-                                       "5,2025-07-01,C,5,100,14,B,0"))
+                                       "5,2025-07-01,C,5,100,14,B,0", "6,2025-07-01,C,5,100,14,W,0") &
+                                "INSERT INTO tCliente VALUES ('W', 'Wells Fargo', 1, 1, 0, '2000');")
         Assert.Equal({"1"}, Keys(form.priroLorDataSet.p63, "NumeroDivisa"))
         Assert.Equal({"2"}, Keys(form.priroLorDataSet.p75b, "NumeroDivisa"))
-        Assert.Equal({"A|5", "A|6", "B|5"}, Keys(form.priroLorDataSet.p78, "ClaveCliente", "NumeroDivisa"))
-        Assert.Equal({"A|5", "B|5"}, Keys(form.priroLorDataSet.p83, "ClaveCliente", "NumeroDivisa"))
-        ' Promissory-note currencies and groups 1021/1022 with a bank as the client.
-        Assert.Equal({"B|5"}, Keys(form.priroLorDataSet.p76, "ClaveCliente", "NumeroDivisa"))
-        Assert.Equal({"B|5"}, Keys(form.priroLorDataSet.p88, "ClaveCliente", "NumeroDivisa"))
-        Assert.Equal({"01|1", "02|1", "05|1", "06|2"}, Keys(form.priroLorDataSet.p212, "InstMonet", "NumOp"))
+        Assert.Equal({"A|5", "A|6", "B|5", "W|5"}, Keys(form.priroLorDataSet.p78, "ClaveCliente", "NumeroDivisa"))
+        Assert.Equal({"A|5", "B|5", "W|5"}, Keys(form.priroLorDataSet.p83, "ClaveCliente", "NumeroDivisa"))
+        ' Legal persons in the first list of activities, and banks (p75 only those abroad) in
+        ' promissory-note currencies (p75, p76) or in groups 1021/1022 (p88).
+        Assert.Equal({"W"}, Keys(form.priroLorDataSet.p87, "ClaveCliente"))
+        Assert.Equal({"W|5"}, Keys(form.priroLorDataSet.p75, "ClaveCliente", "NumeroDivisa"))
+        Assert.Equal({"B|5", "W|5"}, Keys(form.priroLorDataSet.p76, "ClaveCliente", "NumeroDivisa"))
+        Assert.Equal({"B|5", "W|5"}, Keys(form.priroLorDataSet.p88, "ClaveCliente", "NumeroDivisa"))
+        Assert.Equal({"01|1", "02|1", "05|1", "06|3"}, Keys(form.priroLorDataSet.p212, "InstMonet", "NumOp"))
         form.Dispose()
     End Sub
 End Class
