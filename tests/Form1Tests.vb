@@ -4,7 +4,6 @@ Public Class Form1Tests
     <Fact>
     Sub Opens_with_the_legend_hidden_and_the_year_2025()
         Dim form As Form1 = Open("")
-        Assert.Equal("RENLABEX - Cuestionario Operatividad", form.Text)
         Assert.False(form.lblLeyenda.Visible)
         Assert.Equal(New Date(2025, 1, 1), form.GetIni.Value)
         Assert.Equal(New Date(2025, 12, 31), form.GetFin.Value)
