@@ -34,9 +34,9 @@ Module Program
         form.Button1.PerformClick()
     End Sub
 
-    Function Run(operations As String, Optional year As Integer = 2025) As Form1
+    Function Run(operations As String) As Form1
         Dim form As Form1 = Open(operations)
-        Run(form, New Date(year, 1, 1), New Date(year, 12, 31))
+        Run(form, New Date(2025, 1, 1), New Date(2025, 12, 31))
         Return form
     End Function
 
