@@ -32,6 +32,13 @@ Public Class Form1Tests
         Assert.Contains("p0 (1 rows)", form.ReportViewer1.Text)
         Assert.DoesNotContain("p0 (3 rows)", form.ReportViewer1.Text)
         form.Dispose()
+
+        ' A failing query still gives the button back and hides the wait message.
+        form = Open("DROP TABLE tProces;")
+        Assert.ThrowsAny(Of Exception)(Sub() Run(form, New Date(2025, 1, 1), New Date(2025, 12, 31)))
+        Assert.True(form.Button1.Enabled)
+        Assert.False(form.lblLeyenda.Visible)
+        form.Dispose()
     End Sub
 
     <Fact>
