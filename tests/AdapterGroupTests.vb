@@ -1,5 +1,5 @@
-' One test per family of the adapters that the first commit lacked.
-Public Class NewAdapterTests
+' One test for each group of adapters: catalogue answers, operation lists, summaries, client answers and alternate views.
+Public Class AdapterGroupTests
 
     <Fact>
     Sub Catalogue_answers_do_not_depend_on_the_range()
@@ -50,7 +50,7 @@ Public Class NewAdapterTests
     End Sub
 
     <Fact>
-    Sub Further_views_group_their_question_by_month_day_or_client()
+    Sub Alternate_views_group_their_question_by_month_day_or_client()
         Dim form As Form1 = Run(Proces("1,2025-01-10,C,1,100,19,A,0", "2,2025-01-11,V,1,100,19,A,0", "3,2025-02-10,C,1,100,19,B,0",
                                        "4,2025-02-11,C,1,100,19,10000000,0", "5,2025-02-11,C,1,100,19,10000000,0", "6,2025-03-01,C,1,100,19,C,0"))
         Assert.Equal({"1|C|1", "1|V|1", "2|C|3", "3|C|1"}, Keys(form.priroLorDataSet.p94_1, "mes", "Tipo", "NumOp"))

@@ -1,4 +1,4 @@
-' One test per job of the window: it opens, Ejecutar fills the report for the range, closing ends it.
+' One test for each thing the window does: it opens, Ejecutar fills the report for the range, closing ends it.
 Public Class Form1Tests
 
     <Fact>

@@ -1,4 +1,4 @@
-' The rules that the given queries rest on, each checked through Ejecutar against values worked out by hand.
+' The rules that the queries rest on, each checked through Ejecutar against values worked out by hand.
 Public Class RuleTests
 
     <Fact>
